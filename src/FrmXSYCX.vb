@@ -18,7 +18,17 @@ Public Class FrmXSYCX
 
 #Region "窗体加载"
 
-    Private Sub dgvName_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    ''' <summary>
+    ''' Every tab's range runs from the first day of this month to today; the name grid starts hidden.
+    ''' </summary>
+    Private Sub FrmXSYCX_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim dtFirst As Date = DateSerial(Today.Year, Today.Month, 1)
+        dtpBegin1.Value = dtFirst : dtpBegin2.Value = dtFirst : dtpBegin3.Value = dtFirst
+        dtpEnd1.Value = Today : dtpEnd2.Value = Today : dtpEnd3.Value = Today
+        dgvName.Visible = False
+    End Sub
+
+    Private Sub dgvName_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvName.Leave
         dgvName.Visible = False
     End Sub
 

@@ -141,6 +141,43 @@ Partial Public Class dsPrint
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tablerkd = CType(MyBase.Tables("rkd"),rkdDataTable)
+        If ((initTable = true) AndAlso (Not (Me.tablerkd) Is Nothing)) Then
+            Me.tablerkd.InitVars
+        End If
+        Me.tableckd = CType(MyBase.Tables("ckd"),ckdDataTable)
+        If ((initTable = true) AndAlso (Not (Me.tableckd) Is Nothing)) Then
+            Me.tableckd.InitVars
+        End If
+        Me.tabletjd = CType(MyBase.Tables("tjd"),tjdDataTable)
+        If ((initTable = true) AndAlso (Not (Me.tabletjd) Is Nothing)) Then
+            Me.tabletjd.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub InitClass()
+        Me.DataSetName = "dsPrint"
+        Me.Prefix = ""
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tablerkd = New rkdDataTable()
+        MyBase.Tables.Add(Me.tablerkd)
+        Me.tableckd = New ckdDataTable()
+        MyBase.Tables.Add(Me.tableckd)
+        Me.tabletjd = New tjdDataTable()
+        MyBase.Tables.Add(Me.tabletjd)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function ShouldSerializerkd() As Boolean
         Return false
     End Function
@@ -447,6 +484,82 @@ Partial Public Class dsPrint
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New rkdRow(builder)
         End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.col编码 = MyBase.Columns("编码")
+            Me.col名称 = MyBase.Columns("名称")
+            Me.col规格 = MyBase.Columns("规格")
+            Me.col单位 = MyBase.Columns("单位")
+            Me.col产地 = MyBase.Columns("产地")
+            Me.col批号 = MyBase.Columns("批号")
+            Me.col数量 = MyBase.Columns("数量")
+            Me.col有效期 = MyBase.Columns("有效期")
+            Me.col进价 = MyBase.Columns("进价")
+            Me.col零售价 = MyBase.Columns("零售价")
+            Me.col进价金额 = MyBase.Columns("进价金额")
+            Me.col零售金额 = MyBase.Columns("零售金额")
+            Me.col进销差价 = MyBase.Columns("进销差价")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.col编码 = New Global.System.Data.DataColumn("编码", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col编码)
+            Me.col名称 = New Global.System.Data.DataColumn("名称", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col名称)
+            Me.col规格 = New Global.System.Data.DataColumn("规格", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col规格)
+            Me.col单位 = New Global.System.Data.DataColumn("单位", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col单位)
+            Me.col产地 = New Global.System.Data.DataColumn("产地", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col产地)
+            Me.col批号 = New Global.System.Data.DataColumn("批号", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col批号)
+            Me.col数量 = New Global.System.Data.DataColumn("数量", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col数量)
+            Me.col有效期 = New Global.System.Data.DataColumn("有效期", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col有效期)
+            Me.col进价 = New Global.System.Data.DataColumn("进价", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col进价)
+            Me.col零售价 = New Global.System.Data.DataColumn("零售价", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col零售价)
+            Me.col进价金额 = New Global.System.Data.DataColumn("进价金额", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col进价金额)
+            Me.col零售金额 = New Global.System.Data.DataColumn("零售金额", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col零售金额)
+            Me.col进销差价 = New Global.System.Data.DataColumn("进销差价", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col进销差价)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent rkdRowChanged(Me, New rkdRowChangeEvent(CType(e.Row,rkdRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent rkdRowChanging(Me, New rkdRowChangeEvent(CType(e.Row,rkdRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent rkdRowDeleted(Me, New rkdRowChangeEvent(CType(e.Row,rkdRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent rkdRowDeleting(Me, New rkdRowChangeEvent(CType(e.Row,rkdRow), e.Action))
+        End Sub
     End Class
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
@@ -758,6 +871,73 @@ Partial Public Class dsPrint
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New ckdRow(builder)
         End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.col名称 = MyBase.Columns("名称")
+            Me.col规格 = MyBase.Columns("规格")
+            Me.col单位 = MyBase.Columns("单位")
+            Me.col产地 = MyBase.Columns("产地")
+            Me.col批号 = MyBase.Columns("批号")
+            Me.col有效期 = MyBase.Columns("有效期")
+            Me.col数量 = MyBase.Columns("数量")
+            Me.col售价 = MyBase.Columns("售价")
+            Me.col售价金额 = MyBase.Columns("售价金额")
+            Me.col备注 = MyBase.Columns("备注")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.col名称 = New Global.System.Data.DataColumn("名称", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col名称)
+            Me.col规格 = New Global.System.Data.DataColumn("规格", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col规格)
+            Me.col单位 = New Global.System.Data.DataColumn("单位", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col单位)
+            Me.col产地 = New Global.System.Data.DataColumn("产地", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col产地)
+            Me.col批号 = New Global.System.Data.DataColumn("批号", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col批号)
+            Me.col有效期 = New Global.System.Data.DataColumn("有效期", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col有效期)
+            Me.col数量 = New Global.System.Data.DataColumn("数量", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col数量)
+            Me.col售价 = New Global.System.Data.DataColumn("售价", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col售价)
+            Me.col售价金额 = New Global.System.Data.DataColumn("售价金额", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col售价金额)
+            Me.col备注 = New Global.System.Data.DataColumn("备注", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col备注)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent ckdRowChanged(Me, New ckdRowChangeEvent(CType(e.Row,ckdRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent ckdRowChanging(Me, New ckdRowChangeEvent(CType(e.Row,ckdRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent ckdRowDeleted(Me, New ckdRowChangeEvent(CType(e.Row,ckdRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent ckdRowDeleting(Me, New ckdRowChangeEvent(CType(e.Row,ckdRow), e.Action))
+        End Sub
     End Class
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
@@ -1048,6 +1228,76 @@ Partial Public Class dsPrint
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New tjdRow(builder)
         End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.col名称 = MyBase.Columns("名称")
+            Me.col规格 = MyBase.Columns("规格")
+            Me.col单位 = MyBase.Columns("单位")
+            Me.col厂商 = MyBase.Columns("厂商")
+            Me.col数量 = MyBase.Columns("数量")
+            Me.col原批发价 = MyBase.Columns("原批发价")
+            Me.col原零售价 = MyBase.Columns("原零售价")
+            Me.col现批发价 = MyBase.Columns("现批发价")
+            Me.col现零售价 = MyBase.Columns("现零售价")
+            Me.col批发损溢 = MyBase.Columns("批发损溢")
+            Me.col零售损溢 = MyBase.Columns("零售损溢")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.col名称 = New Global.System.Data.DataColumn("名称", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col名称)
+            Me.col规格 = New Global.System.Data.DataColumn("规格", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col规格)
+            Me.col单位 = New Global.System.Data.DataColumn("单位", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col单位)
+            Me.col厂商 = New Global.System.Data.DataColumn("厂商", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col厂商)
+            Me.col数量 = New Global.System.Data.DataColumn("数量", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col数量)
+            Me.col原批发价 = New Global.System.Data.DataColumn("原批发价", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col原批发价)
+            Me.col原零售价 = New Global.System.Data.DataColumn("原零售价", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col原零售价)
+            Me.col现批发价 = New Global.System.Data.DataColumn("现批发价", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col现批发价)
+            Me.col现零售价 = New Global.System.Data.DataColumn("现零售价", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col现零售价)
+            Me.col批发损溢 = New Global.System.Data.DataColumn("批发损溢", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col批发损溢)
+            Me.col零售损溢 = New Global.System.Data.DataColumn("零售损溢", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.col零售损溢)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent tjdRowChanged(Me, New tjdRowChangeEvent(CType(e.Row,tjdRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent tjdRowChanging(Me, New tjdRowChangeEvent(CType(e.Row,tjdRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent tjdRowDeleted(Me, New tjdRowChangeEvent(CType(e.Row,tjdRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent tjdRowDeleting(Me, New tjdRowChangeEvent(CType(e.Row,tjdRow), e.Action))
+        End Sub
     End Class
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
