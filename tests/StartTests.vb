@@ -25,11 +25,7 @@ Public Class StartTests
         FreshData()
         Dim Tries As New Queue(Of String)({"", "999"})
         Dim Seen = RunMain(Sub(F)
-                               If TypeOf F Is FrmLogin Then
-                                   If Tries.Count > 0 Then Login(F, Tries.Dequeue()) Else CType(F, FrmLogin).btnCancel.PerformClick()
-                               ElseIf TypeOf F IsNot FrmMain Then
-                                   F.Close()
-                               End If
+                               If TypeOf F Is FrmLogin AndAlso Tries.Count > 0 Then Login(F, Tries.Dequeue()) Else Decline(F)
                            End Sub)
         Assert.Equal({"FrmLogin", "请输入密码！", "FrmLogin", "密码错误，请重新输入！", "FrmLogin"}, Seen)
     End Sub
