@@ -38,7 +38,7 @@ Public Class FrmXSYCX
     ''' <summary>
     ''' Every close button closes the whole form, not just its own tab.
     ''' </summary>
-    Private Sub btnClose_Click1(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
 
